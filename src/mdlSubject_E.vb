@@ -1,7 +1,7 @@
+''' <summary>
+''' Public fields rather than constants, so other code can reassign them at run time.
+''' </summary>
 Module mdlSubject_E
-    ''' <summary>
-    ''' Public fields rather than constants, so other code can reassign them at run time.
-    ''' </summary>
     Public MY_SUBJECT_CODE As String = "Z"
     Public MY_SUBJECT_JPN As String = "総合"
     Public MY_SUBJECT_ENG As String = "General"
