@@ -1,4 +1,4 @@
-Public Class JobTests
+Public Class LibraryTests
 
     <Fact>
     Public Sub WindowStylesCombineWithOrAndTestWithAnd()
